@@ -26,7 +26,7 @@ Public Class SignLingo
         Try
             ' Each letter needs a matching .ico file under the sign folder. A missing or
             ' unreadable file is ignored and the old picture stays.
-            pSL.Image = Bitmap.FromFile(Application.StartupPath + "\sign\" + ICO + ".ico")
+            pSL.Image = Bitmap.FromFile(IO.Path.Combine(Application.StartupPath, "sign", ICO + ".ico"))
         Catch ex As Exception
         End Try
     End Function
