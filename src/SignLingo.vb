@@ -119,6 +119,7 @@ Public Class SignLingo
             If (IsKey(Registry.CurrentUser, "Software\ExampleSoft\SignLingo") = False) Then
                 'Create Key
                 RegKey = Registry.CurrentUser.CreateSubKey("Software\ExampleSoft\SignLingo")
+                RegKey.Close()
             End If
             ' Opened read-only here; Closing reopens it writable to save. A missing Left or Top
             ' value falls back to 100. If the key cannot be opened, RegKey is Nothing and the
@@ -126,6 +127,7 @@ Public Class SignLingo
             RegKey = Registry.CurrentUser.OpenSubKey("Software\ExampleSoft\SignLingo", False)
             Me.Left = RegKey.GetValue("Left", 100)
             Me.Top = RegKey.GetValue("Top", 100)
+            RegKey.Close()
         Catch ex As Exception
 
         End Try
@@ -135,11 +137,14 @@ Public Class SignLingo
 
         'Store Current Position
         Try
+            ' A minimized or maximized window saves the position it returns to when restored.
+            Dim Pos As Rectangle = If(Me.WindowState = FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
             ' If the key is missing, RegKey is Nothing, SetValue throws, and the catch skips
             ' saving the position.
             RegKey = Registry.CurrentUser.OpenSubKey("Software\ExampleSoft\SignLingo", True)
-            RegKey.SetValue("Left", Me.Left)
-            RegKey.SetValue("Top", Me.Top)
+            RegKey.SetValue("Left", Pos.Left)
+            RegKey.SetValue("Top", Pos.Top)
+            RegKey.Close()
         Catch ex As Exception
 
         End Try
